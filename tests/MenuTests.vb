@@ -39,9 +39,7 @@ Public Class MenuTests
             Sub()
                 Dim menu = Screen(Of Form1)()
                 Click(menu, icon)
-                Assert.True(menu.IsDisposed)
-                Assert.IsType(opens, Application.OpenForms(0))
-                Assert.Equal(1, Application.OpenForms.Count)
+                AssertMovedOn(menu, opens)
             End Sub))
     End Sub
 
@@ -52,17 +50,21 @@ Public Class MenuTests
 
     ''' <summary>
     ''' Another window is left open, so the program ends only if the screen's own close ends it.
+    ''' The bonus screen still ends it after its start button showed the hint.
     ''' </summary>
     <Theory>
-    <InlineData(0)>
-    <InlineData(2)>
-    <InlineData(4)>
-    <InlineData(5)>
-    Sub ClosingAScreenByHandEndsTheProgram(ByVal menuIcon As Integer)
+    <InlineData(0, 0)>
+    <InlineData(2, 0)>
+    <InlineData(4, 0)>
+    <InlineData(5, 0)>
+    <InlineData(5, 13)>
+    Sub ClosingAScreenByHandEndsTheProgram(ByVal menuIcon As Integer, ByVal firstIcon As Integer)
+        Array.Clear(Form40.cr, 0, 10)
         Assert.True(RunProgram(
             Sub()
                 If menuIcon > 0 Then Click(Screen(Of Form1)(), menuIcon)
                 Dim shown = Application.OpenForms(0)
+                If firstIcon > 0 Then Click(shown, firstIcon)
                 Call New Form().Show()
                 shown.Close()
             End Sub))

@@ -54,6 +54,12 @@ Friend Module Program
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
+    ''' <summary>The screen closed, and the one screen open now is of type opens.</summary>
+    Sub AssertMovedOn(ByVal from As Form, ByVal opens As Type)
+        Assert.True(from.IsDisposed)
+        Assert.IsType(opens, Application.OpenForms.Cast(Of Form)().Single())
+    End Sub
+
     Function Flash(ByVal f As Form, ByVal n As Integer) As Control
         Return f.Controls.Find("AxShockwaveFlash" & n, True)(0)
     End Function

@@ -5,23 +5,44 @@ Imports _2
 ''' </summary>
 Public Class SelectionTests
 
-    Private Shared Function Open(Of T As Form)(ByVal menuIcon As Integer) As T
-        Click(Screen(Of Form1)(), menuIcon)
-        Return Screen(Of T)()
+    Private Shared Function Picks(ByVal menuIcon As Integer) As Integer()
+        Return If(menuIcon = 2, Form3.br, If(menuIcon = 4, Form5.dr, Form40.cr))
     End Function
 
-    <Fact>
-    Sub FiveYearOldsPickAndUnpickGames()
+    ''' <summary>
+    ''' Opens a screen from the menu. The bonus screen keeps its picks from an earlier visit, so
+    ''' they are cleared first.
+    ''' </summary>
+    Private Shared Function Open(ByVal menuIcon As Integer) As Form
+        If menuIcon = 5 Then Array.Clear(Form40.cr, 0, 10)
+        Click(Screen(Of Form1)(), menuIcon)
+        Return Application.OpenForms(0)
+    End Function
+
+    <Theory>
+    <InlineData(2)>
+    <InlineData(4)>
+    <InlineData(5)>
+    Sub IconsPickAndUnpick(ByVal menuIcon As Integer)
         RunProgram(
             Sub()
-                Form3.br(7) = 1
-                Dim f = Open(Of Form3)(2)
-                Assert.All(Form3.br, Sub(b) Assert.Equal(0, b))
-                Assert.False(Flash(f, 17).Visible)
+                Dim f = Open(menuIcon)
                 Click(f, 4)
-                Assert.Equal(1, Form3.br(3))
+                Assert.Equal(1, Picks(menuIcon)(3))
                 Click(f, 4)
-                Assert.Equal(0, Form3.br(3))
+                Assert.Equal(0, Picks(menuIcon)(3))
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(2)>
+    <InlineData(4)>
+    Sub PicksFromAnEarlierVisitAreCleared(ByVal menuIcon As Integer)
+        RunProgram(
+            Sub()
+                Picks(menuIcon)(7) = 1
+                Open(menuIcon)
+                Assert.All(Picks(menuIcon), Sub(b) Assert.Equal(0, b))
             End Sub)
     End Sub
 
@@ -29,7 +50,8 @@ Public Class SelectionTests
     Sub FiveYearOldsSelectAllPlaysTheUnpickedGames()
         RunProgram(
             Sub()
-                Dim f = Open(Of Form3)(2)
+                Dim f = Open(2)
+                Assert.False(Flash(f, 17).Visible)
                 Click(f, 2)
                 Click(f, 11)
                 Assert.All(Form3.br, Sub(b) Assert.Equal(1, b))
@@ -37,33 +59,6 @@ Public Class SelectionTests
                 Click(f, 1)
                 Click(f, 2)
                 Assert.Equal({0, 0}, Form3.br.Take(2))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Sub ThreeYearOldsPickAndUnpickGames()
-        RunProgram(
-            Sub()
-                Form5.dr(7) = 1
-                Dim f = Open(Of Form5)(4)
-                Assert.All(Form5.dr, Sub(b) Assert.Equal(0, b))
-                Click(f, 4)
-                Assert.Equal(1, Form5.dr(3))
-                Click(f, 4)
-                Assert.Equal(0, Form5.dr(3))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Sub BonusClipsArePickedAndUnpicked()
-        RunProgram(
-            Sub()
-                Array.Clear(Form40.cr, 0, 10)
-                Dim f = Open(Of Form40)(5)
-                Click(f, 4)
-                Assert.Equal(1, Form40.cr(3))
-                Click(f, 4)
-                Assert.Equal(0, Form40.cr(3))
             End Sub)
     End Sub
 
@@ -77,22 +72,20 @@ Public Class SelectionTests
     Sub SelectAllAndClearAll(ByVal menuIcon As Integer, ByVal count As Integer, ByVal selectAll As Integer, ByVal clearAll As Integer)
         RunProgram(
             Sub()
-                Array.Clear(Form40.cr, 0, 10)
-                Click(Screen(Of Form1)(), menuIcon)
-                Dim f = Application.OpenForms(0)
-                Dim picks = If(menuIcon = 4, Form5.dr, Form40.cr).Take(count)
+                Dim f = Open(menuIcon)
+                Dim slots = Picks(menuIcon).Take(count)
                 Click(f, 2)
                 Click(f, selectAll)
-                Assert.All(picks, Sub(b) Assert.Equal(1, b))
+                Assert.All(slots, Sub(b) Assert.Equal(1, b))
                 Click(f, clearAll)
-                Assert.All(picks, Sub(b) Assert.Equal(0, b))
+                Assert.All(slots, Sub(b) Assert.Equal(0, b))
                 Click(f, selectAll)
-                Assert.All(picks, Sub(b) Assert.Equal(0, b))
+                Assert.All(slots, Sub(b) Assert.Equal(0, b))
                 ' Clear all played every icon back off, so this click picks icon 1 again.
                 Click(f, 1)
-                Assert.Equal(1, picks(0))
+                Assert.Equal(1, slots(0))
                 Click(f, selectAll)
-                Assert.All(picks, Sub(b) Assert.Equal(1, b))
+                Assert.All(slots, Sub(b) Assert.Equal(1, b))
             End Sub)
     End Sub
 
@@ -129,16 +122,12 @@ Public Class SelectionTests
     Sub StartOpensTheFirstPickedScreen(ByVal menuIcon As Integer, ByVal start As Integer, ByVal slot As Integer, ByVal opens As Type)
         Assert.False(RunProgram(
             Sub()
-                Array.Clear(Form40.cr, 0, 10)
-                Click(Screen(Of Form1)(), menuIcon)
-                Dim f = Application.OpenForms(0)
+                Dim f = Open(menuIcon)
                 Dim last = If(menuIcon = 5, 6, 10)
                 Click(f, slot + 1)
                 If slot + 1 < last Then Click(f, last)
                 Click(f, start)
-                Assert.True(f.IsDisposed)
-                Assert.IsType(opens, Application.OpenForms(0))
-                Assert.Equal(1, Application.OpenForms.Count)
+                AssertMovedOn(f, opens)
             End Sub))
     End Sub
 
@@ -153,30 +142,14 @@ Public Class SelectionTests
     Sub StartWithNothingPickedHintsAndBackOpensTheMenu(ByVal menuIcon As Integer, ByVal start As Integer, ByVal back As Integer)
         Assert.False(RunProgram(
             Sub()
-                Array.Clear(Form40.cr, 0, 10)
-                Click(Screen(Of Form1)(), menuIcon)
-                Dim f = Application.OpenForms(0)
+                Dim f = Open(menuIcon)
                 Click(f, start)
                 Assert.Equal("nosen.swf", Flash(f, 16).Text)
                 Assert.False(f.IsDisposed)
                 Click(f, 16)
                 Assert.Equal("gsentaku.swf", Flash(f, 16).Text)
                 Click(f, back)
-                Assert.True(f.IsDisposed)
-                Assert.IsType(Of Form1)(Application.OpenForms(0))
-                Assert.Equal(1, Application.OpenForms.Count)
-            End Sub))
-    End Sub
-
-    <Fact>
-    Sub BonusScreenClosedByHandAfterTheHintEndsTheProgram()
-        Assert.True(RunProgram(
-            Sub()
-                Array.Clear(Form40.cr, 0, 10)
-                Dim f = Open(Of Form40)(5)
-                Click(f, 13)
-                Call New Form().Show()
-                f.Close()
+                AssertMovedOn(f, GetType(Form1))
             End Sub))
     End Sub
 
@@ -192,21 +165,15 @@ Public Class SelectionTests
             For i = 0 To 9
                 ff(i) = If(i = 3, 0, 1)
             Next
-            RunProgram(
-                Sub()
-                    Click(Screen(Of Form1)(), menuIcon)
-                    Assert.False(Flash(Application.OpenForms(0), special).Visible)
-                End Sub)
+            RunProgram(Sub() Assert.False(Flash(Open(menuIcon), special).Visible))
             ff(3) = 1
-            RunProgram(
+            Assert.False(RunProgram(
                 Sub()
-                    Click(Screen(Of Form1)(), menuIcon)
-                    Dim f = Application.OpenForms(0)
+                    Dim f = Open(menuIcon)
                     Assert.True(Flash(f, special).Visible)
                     Click(f, special)
-                    Assert.IsType(opens, Application.OpenForms(0))
-                    Assert.Equal(1, Application.OpenForms.Count)
-                End Sub)
+                    AssertMovedOn(f, opens)
+                End Sub))
         Finally
             Array.Clear(ff, 0, 10)
         End Try
