@@ -59,11 +59,9 @@ Public Class MenuTests
     <InlineData(5, 0)>
     <InlineData(5, 13)>
     Sub ClosingAScreenByHandEndsTheProgram(ByVal menuIcon As Integer, ByVal firstIcon As Integer)
-        Array.Clear(Form40.cr, 0, 10)
         Assert.True(RunProgram(
             Sub()
-                If menuIcon > 0 Then Click(Screen(Of Form1)(), menuIcon)
-                Dim shown = Application.OpenForms(0)
+                Dim shown = If(menuIcon > 0, Open(menuIcon), Screen(Of Form1)())
                 If firstIcon > 0 Then Click(shown, firstIcon)
                 Call New Form().Show()
                 shown.Close()

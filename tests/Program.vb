@@ -54,6 +54,16 @@ Friend Module Program
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
+    ''' <summary>
+    ''' Opens a screen from the menu. The bonus screen keeps its picks from an earlier visit, so
+    ''' they are cleared first.
+    ''' </summary>
+    Function Open(ByVal menuIcon As Integer) As Form
+        If menuIcon = 5 Then Array.Clear(_2.Form40.cr, 0, 10)
+        Click(Screen(Of _2.Form1)(), menuIcon)
+        Return Application.OpenForms(0)
+    End Function
+
     ''' <summary>The screen closed, and the one screen open now is of type opens.</summary>
     Sub AssertMovedOn(ByVal from As Form, ByVal opens As Type)
         Assert.True(from.IsDisposed)

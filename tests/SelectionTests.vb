@@ -9,16 +9,6 @@ Public Class SelectionTests
         Return If(menuIcon = 2, Form3.br, If(menuIcon = 4, Form5.dr, Form40.cr))
     End Function
 
-    ''' <summary>
-    ''' Opens a screen from the menu. The bonus screen keeps its picks from an earlier visit, so
-    ''' they are cleared first.
-    ''' </summary>
-    Private Shared Function Open(ByVal menuIcon As Integer) As Form
-        If menuIcon = 5 Then Array.Clear(Form40.cr, 0, 10)
-        Click(Screen(Of Form1)(), menuIcon)
-        Return Application.OpenForms(0)
-    End Function
-
     <Theory>
     <InlineData(2)>
     <InlineData(4)>
