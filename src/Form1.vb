@@ -138,9 +138,10 @@ Public Class Form1
         ' The background picture is given the whole form size so it keeps covering the form.
         PictureBox1.Size = Size
         ' The cursor is clipped again only when both width and height shrank; meh and mew hold the
-        ' previous size for this check.
+        ' previous size for this check. A minimized window's bounds lie off the screen, so
+        ' minimizing sets no clip.
         If mew > Me.Width Then
-            If meh > Me.Height Then
+            If meh > Me.Height And Me.WindowState <> FormWindowState.Minimized Then
                 Dim r As New Rectangle(Me.Location, Me.Size)
                 Cursor.Clip = r '画面縮小の際に画面外へカーソルが飛ばないよう設定
             End If
