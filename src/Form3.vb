@@ -292,47 +292,47 @@ Public Class Form3
             ' next form opens.
             flg = False
             If br(0) = 1 Then
-                Dim A As New Form2()
-                A.Visible = True
+                Dim frm2 As New Form2()
+                frm2.Visible = True
                 Me.Close()
 
             ElseIf br(1) = 1 Then
 
-                Dim A As New Form19()
-                A.Visible = True
+                Dim frm19 As New Form19()
+                frm19.Visible = True
                 Me.Close()
             ElseIf br(2) = 1 Then
-                Dim A As New Form16()
-                A.Visible = True
+                Dim frm16 As New Form16()
+                frm16.Visible = True
                 Me.Close()
             ElseIf br(3) = 1 Then
-                Dim A As New Form20()
-                A.Visible = True
+                Dim frm20 As New Form20()
+                frm20.Visible = True
                 Me.Close()
             ElseIf br(4) = 1 Then
 
-                Dim A As New Form26()
-                A.Visible = True
+                Dim frm26 As New Form26()
+                frm26.Visible = True
                 Me.Close()
             ElseIf br(5) = 1 Then
-                Dim A As New Form25
-                A.Visible = True
+                Dim frm25 As New Form25
+                frm25.Visible = True
                 Me.Close()
             ElseIf br(6) = 1 Then
-                Dim A As New Form32
-                A.Visible = True
+                Dim frm32 As New Form32
+                frm32.Visible = True
                 Me.Close()
             ElseIf br(7) = 1 Then
-                Dim A As New Form33
-                A.Visible = True
+                Dim frm33 As New Form33
+                frm33.Visible = True
                 Me.Close()
             ElseIf br(8) = 1 Then
-                Dim A As New Form34
-                A.Visible = True
+                Dim frm34 As New Form34
+                frm34.Visible = True
                 Me.Close()
             ElseIf br(9) = 1 Then
-                Dim A As New Form37
-                A.Visible = True
+                Dim frm37 As New Form37
+                frm37.Visible = True
                 Me.Close()
             End If
         Else
@@ -346,8 +346,8 @@ Public Class Form3
         ' Cleared before Close so closing this form does not end the application when
         ' returning to Form1.
         flg = False
-        Dim A As New Form1()
-        A.Visible = True
+        Dim frm1 As New Form1()
+        frm1.Visible = True
         Me.Close()
     End Sub
 
@@ -412,8 +412,8 @@ Public Class Form3
 
     Private Sub AxShockwaveFlash14_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxShockwaveFlash14.Enter
         flg = False
-        Dim A As New Form48()
-        A.Visible = True
+        Dim frm48 As New Form48()
+        frm48.Visible = True
         Me.Close()
     End Sub
 

@@ -133,28 +133,28 @@ Partial Public Class Form40
         If cr(0) = 1 Or cr(1) = 1 Or cr(2) = 1 Or cr(3) = 1 Or cr(4) = 1 Or cr(5) = 1 Then
             flg = False
             If cr(0) = 1 Then
-                Dim ob1 As New Form41
-                ob1.Visible = True
+                Dim frm41 As New Form41
+                frm41.Visible = True
                 Me.Close()
             ElseIf cr(1) = 1 Then
-                Dim ob2 As New Form42
-                ob2.Visible = True
+                Dim frm42 As New Form42
+                frm42.Visible = True
                 Me.Close()
             ElseIf cr(2) = 1 Then
-                Dim ob3 As New Form43
-                ob3.Visible = True
+                Dim frm43 As New Form43
+                frm43.Visible = True
                 Me.Close()
             ElseIf cr(3) = 1 Then
-                Dim ob4 As New Form44
-                ob4.Visible = True
+                Dim frm44 As New Form44
+                frm44.Visible = True
                 Me.Close()
             ElseIf cr(4) = 1 Then
-                Dim ob5 As New Form45
-                ob5.Visible = True
+                Dim frm45 As New Form45
+                frm45.Visible = True
                 Me.Close()
             ElseIf cr(5) = 1 Then
-                Dim ob6 As New Form50
-                ob6.Visible = True
+                Dim frm50 As New Form50
+                frm50.Visible = True
                 Me.Close()
             End If
         Else
@@ -170,8 +170,8 @@ Partial Public Class Form40
     ''' </summary>
     Private Sub AxShockwaveFlash14_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AxShockwaveFlash14.Enter
         flg = False
-        Dim ob As New Form1
-        ob.Visible = True
+        Dim frm1 As New Form1
+        frm1.Visible = True
         Me.Close()
     End Sub
     ''' <summary>
