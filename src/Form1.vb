@@ -55,8 +55,7 @@ Public Class Form1
         ' Cursor.Position and Cursor.Clip use screen coordinates, and the clip is the form's outer
         ' bounds.
         Cursor.Position = New Point(5, 30)
-        Dim r As New Rectangle(Me.Location, Me.Size)
-        Cursor.Clip = r
+        Cursor.Clip = New Rectangle(Me.Location, Me.Size)
 
         ' Loading at level 0 replaces any movie the control already holds.
         AxShockwaveFlash1.LoadMovie(0, flash2)
@@ -142,8 +141,7 @@ Public Class Form1
         ' minimizing sets no clip.
         If mew > Me.Width Then
             If meh > Me.Height And Me.WindowState <> FormWindowState.Minimized Then
-                Dim r As New Rectangle(Me.Location, Me.Size)
-                Cursor.Clip = r '画面縮小の際に画面外へカーソルが飛ばないよう設定
+                Cursor.Clip = New Rectangle(Me.Location, Me.Size) '画面縮小の際に画面外へカーソルが飛ばないよう設定
             End If
         End If
         meh = Me.Height
@@ -165,9 +163,7 @@ Public Class Form1
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         ' Setting the clip again on every move over the background keeps it at the window's
         ' current position.
-        Dim re As New Rectangle(Me.Location, Me.Size)
-
-        Cursor.Clip = re
+        Cursor.Clip = New Rectangle(Me.Location, Me.Size)
     End Sub
     '-----------------------------------------------------------------
     '[名称] AxShockwaveFlash2_Enter

@@ -95,8 +95,7 @@ Partial Public Class Form40
         Cursor.Position = New Point(10, 30)
         ' The clip rectangle is the whole window in screen coordinates, taken from its current
         ' position.
-        Dim rect As New Rectangle(Me.Location, Me.Size)
-        Cursor.Clip = rect
+        Cursor.Clip = New Rectangle(Me.Location, Me.Size)
 
         ' Equal minimum and maximum pin the window at 950 by 440.
         Me.MaximumSize = New Size(950, 440)
@@ -117,8 +116,7 @@ Partial Public Class Form40
     ''' Rebuilding the rectangle on every move keeps the clip on the window's current position.
     ''' </summary>
     Private Sub PictureBox1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
-        Dim rect As New Rectangle(Me.Location, Me.Size)
-        Cursor.Clip = rect
+        Cursor.Clip = New Rectangle(Me.Location, Me.Size)
 
     End Sub
 
