@@ -142,15 +142,9 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
-        Dim x, y As Integer
-        x = gb1.Width
-        y = gb1.Height
-
         ' The group box keeps fixed margins. For example, a 1048 by 510 form gives a 792 by
         ' 296 box.
         gb1.Size = New Size(Me.Width - 256, Me.Height - 214)
-        x = gb1.Width - x
-        y = gb1.Height - y
 
     End Sub
 
